@@ -1,0 +1,62 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SaveImageAsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SaveAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RefreshToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StopToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoBackToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoFowrardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sb As System.Windows.Forms.StatusStrip
+    Friend WithEvents sbStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripProgressBar1 As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents sbProgress As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents sbDocType As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents sbEncryption As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents sbLoading As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents imlTabIcon As System.Windows.Forms.ImageList
+    Friend WithEvents FavIcons As System.Windows.Forms.ImageList
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents SaveFileDialog2 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents RefreshTabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RefreshAllTabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyLinkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents history1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents HistoryDeleteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RestartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator24 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CookiesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDropDownButton2 As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents GoogleDefaultToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AskToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BaiduToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CnetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CrawlerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DuckDuckGoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FaceBookToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LycosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayboyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SoftpediaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TwitterToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents YahooToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents YouTubeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WikipediaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CyvazaHelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RefreshAllTabsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+
+End Class
