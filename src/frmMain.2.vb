@@ -75,7 +75,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub frmMain_ControlAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.ControlEventArgs)
+    Private Sub frmMain_ControlAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.ControlEventArgs) Handles Me.ControlAdded
 
         ' Errors are skipped so that the handlers below are still attached when a settings read
         ' fails.
@@ -118,7 +118,7 @@ Partial Public Class frmMain
         Me.Size = My.Settings.MainFormSize
     End Sub
 
-    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
 
         My.Settings.Save()
