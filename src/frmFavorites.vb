@@ -64,9 +64,9 @@ Public Class frmFavorites
             ' while both were filled in the same order.
             My.Settings.Favorites_Menu.RemoveAt(foo)
 
-            ' The dropdown holds 9 items ahead of the favourites, so list index 0 is dropdown
-            ' index 9 and list index 2 is dropdown index 11.
-            frmMain.tsBtnFavorites.DropDownItems.RemoveAt(foo + 9)
+            ' The dropdown holds 7 items ahead of the favourites, so list index 0 is dropdown
+            ' index 7 and list index 2 is dropdown index 9.
+            frmMain.tsBtnFavorites.DropDownItems.RemoveAt(foo + 7)
         End If
     End Sub
 
@@ -74,8 +74,8 @@ Public Class frmFavorites
         If MessageBox.Show("Are you sure Remove All Favorites ?", "Nave Cyvaza", MessageBoxButtons.YesNo) = DialogResult.Yes Then
             Dim FavoriteCount As Integer = My.Settings.Favorites_Menu.Count
             Dim i As Integer
-            For i = 0 To i - 1
-                frmMain.tsBtnFavorites.DropDownItems.RemoveAt(i + 9)
+            For i = FavoriteCount - 1 To 0 Step -1
+                frmMain.tsBtnFavorites.DropDownItems.RemoveAt(i + 7)
             Next
             My.Settings.Favorites_Menu.Clear()
             lstFavorites.Items.Clear()

@@ -67,7 +67,9 @@ Namespace Mono.WebKit
         Private ReadOnly history As New List(Of String)
         Private index As Integer = -1
         Private loadNumber As Integer
-        Private page As Document
+        ' As a real engine does, it starts on a blank page.
+        Private page As New Document("about:blank", BlankPage)
+        Private Const BlankPage As String = "<html><head><title></title></head><body></body></html>"
         ' The window's thread, where the engine was made.
         Private ReadOnly context As SynchronizationContext = If(SynchronizationContext.Current, New SynchronizationContext())
         Private newWindowHandlers As CreateNewWindowEventHandler
@@ -233,7 +235,7 @@ Namespace Mono.WebKit
             Dim length As Integer
             Try
                 If url.StartsWith("about:", StringComparison.OrdinalIgnoreCase) Then
-                    html = "<html><head><title></title></head><body></body></html>"
+                    html = BlankPage
                 Else
                     Using response As WebResponse = WebRequest.Create(url).GetResponse(), reader As New StreamReader(response.GetResponseStream())
                         html = reader.ReadToEnd()
