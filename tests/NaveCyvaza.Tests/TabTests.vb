@@ -1,0 +1,100 @@
+Imports Microsoft.Win32
+
+' J4 and J5: tabs and windows.
+Public Class TabTests
+
+    Private Shared Sub SetStartPage(ByVal address As String)
+        Using key = Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\Main")
+            key.SetValue("Start Page", address)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TabsAddCloseAndFollowTheTable()
+        UI.Run(Sub()
+                   Dim home = UI.PageFile("tabhome.html", "<html><head><title>Tab Home</title></head></html>")
+                   SetStartPage(home)
+                   Dim f = UI.Main()
+                   ' widths the first commit's table gives for 2 to 13 tabs
+                   Dim widths = {250, 250, 250, 200, 165, 140, 125, 110, 100, 90, 80, 80}
+                   For count = 2 To 13
+                       If count Mod 2 = 0 Then
+                           UI.Click(f.PictureBox2)
+                       Else
+                           f.AddTabToolStripMenuItem.PerformClick()
+                       End If
+                       Assert.Equal(count, f.TabControl1.TabCount)
+                       Assert.Equal(widths(count - 2), f.TabControl1.ItemSize.Width)
+                       Assert.Same(f.TabControl1.TabPages(count - 1), f.TabControl1.SelectedTab)
+                   Next
+                   f.ToolStripButton5.PerformClick()
+                   Assert.Equal(14, f.TabControl1.TabCount)
+                   f.CloseTabToolStripMenuItem.PerformClick()
+                   Assert.Equal(13, f.TabControl1.TabCount)
+                   Assert.True(f.ToolStripButton5.Visible)
+                   Assert.False(f.PictureBox2.Visible)
+
+                   ' each new tab loads the home page through its own browser
+                   Dim last = UI.Page(f)
+                   UI.WaitFor(Function() last.Url IsNot Nothing AndAlso last.Url.ToString = home, "the new tab's home page")
+                   UI.WaitFor(Function() f.TabControl1.SelectedTab.Text = "Tab Home", "the new tab's caption")
+                   Assert.NotSame(f.TabControl1.TabPages(0).Controls(0), last)
+
+                   ' the address box follows the selected tab
+                   f.ComboBox1.Text = "elsewhere"
+                   f.TabControl1.SelectedIndex = 5
+                   Assert.Equal(home, f.ComboBox1.Text)
+
+                   While f.TabControl1.TabCount > 4
+                       f.CloseTabToolStripMenuItem.PerformClick()
+                   End While
+                   Assert.Equal(250, f.TabControl1.ItemSize.Width)
+                   Assert.True(f.PictureBox2.Visible)
+                   Assert.False(f.ToolStripButton5.Visible)
+
+                   f.CloseAllTabsToolStripMenuItem.PerformClick()
+                   Assert.Equal(1, f.TabControl1.TabCount)
+                   f.RemoveTabToolStripMenuItem.PerformClick()
+                   Assert.Equal(1, f.TabControl1.TabCount)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WindowsTrayFullScreenAndExit()
+        UI.Run(Sub()
+                   Dim popup = UI.PageFile("popup.html", "<html><head><title>Popup</title></head></html>")
+                   Dim f = UI.Main()
+                   Dim web = UI.Page(f)
+
+                   ' a page's new-window request, with the link in the status text as the engine sets it
+                   GetType(WebBrowserBase).GetField("status", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(web, popup)
+                   GetType(WebBrowser).GetMethod("OnNewWindowInternal", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(web, Nothing)
+                   Assert.Equal(2, f.TabControl1.TabCount)
+                   UI.WaitFor(Function() f.TabControl1.SelectedTab.Text = "Popup", "the popup in a new tab")
+                   Assert.Equal(1, Application.OpenForms.OfType(Of frmMain).Count())
+
+                   f.NewWindowToolStripMenuItem.PerformClick()
+                   Assert.Equal(2, Application.OpenForms.OfType(Of frmMain).Count())
+
+                   f.MinimizeToTrayToolStripMenuItem.PerformClick()
+                   Assert.False(f.Visible)
+                   Assert.True(f.NotifyIcon1.Visible)
+                   f.RestoreToolStripMenuItem.PerformClick()
+                   Assert.True(f.Visible)
+
+                   f.FullScreenToolStripMenuItem1.PerformClick()
+                   Assert.Equal(FormBorderStyle.None, f.FormBorderStyle)
+                   Assert.True(f.FullScreenToolStripMenuItem.Checked)
+                   f.FullScreenToolStripMenuItem.PerformClick()
+                   Assert.Equal(FormBorderStyle.Sizable, f.FormBorderStyle)
+                   Assert.False(f.FullScreenToolStripMenuItem1.Checked)
+
+                   Dim question As String = ""
+                   UI.Answer("Yes", asked:=Sub(q) question = q)
+                   f.mnuExit.PerformClick()
+                   Assert.Contains("More than one Tab is open", question)
+                   Assert.False(Application.OpenForms.Cast(Of Form).Contains(f))
+               End Sub)
+    End Sub
+
+End Class
