@@ -75,7 +75,7 @@ Public Module UI
                                        If f.Modal AndAlso b IsNot Nothing Then
                                            timer.Stop()
                                            If asked IsNot Nothing Then asked(String.Join(" ", AllControls(f).Select(Function(c) c.Text)) & " " & f.Text & " " & MessageText(f))
-                                           If text IsNot Nothing Then AllControls(f).OfType(Of TextBox)().First().Text = text
+                                           If text IsNot Nothing Then AllControls(f).First(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle <> ComboBoxStyle.DropDownList)).Text = text
                                            b.PerformClick()
                                            Return
                                        End If
