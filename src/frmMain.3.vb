@@ -409,6 +409,7 @@ Partial Public Class frmMain
 
     'Btn For Settings cookies
     Private Sub CookiesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CookiesToolStripMenuItem.Click
+        On Error Resume Next ' For Code Error Prevenction (a system with no cookies folder)
         ' Process.Start on a folder path opens it in a shell window, not in a browser tab.
         Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.Cookies))
     End Sub
