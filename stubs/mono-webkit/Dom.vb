@@ -468,7 +468,11 @@ Namespace Mono.WebKit
             For Each tag As Match In Regex.Matches(html, "<([a-zA-Z][\w-]*)((?:[^>""']|""[^""]*""|'[^']*')*)>")
                 Dim element As New Element(Me, tag.Groups(1).Value, tag.Value)
                 For Each a As Match In Regex.Matches(tag.Groups(2).Value, "([^\s=/]+)(?:\s*=\s*(?:""([^""]*)""|'([^']*)'|([^\s>]+)))?")
-                    element.SetAttribute(a.Groups(1).Value, Net.WebUtility.HtmlDecode(a.Groups(2).Value & a.Groups(3).Value & a.Groups(4).Value))
+                    Dim value As String = Net.WebUtility.HtmlDecode(a.Groups(2).Value & a.Groups(3).Value & a.Groups(4).Value)
+                    ' Links and sources read as full addresses, as a browser's DOM gives them
+                    Dim full As Uri = Nothing
+                    If {"href", "src"}.Contains(a.Groups(1).Value.ToLowerInvariant()) AndAlso Uri.TryCreate(New Uri(url), value, full) Then value = full.AbsoluteUri
+                    element.SetAttribute(a.Groups(1).Value, value)
                 Next
                 Elements.Add(element)
             Next
