@@ -229,8 +229,27 @@ Namespace Mono.WebKit
 
     End Class
 
-    Public Class ElementCollection
+    Public Class NodeList
         Inherits ArrayList
+        Implements INodeList
+
+        Public Property Node(ByVal index As Integer) As INode Implements INodeList.Item
+            Get
+                Return CType(MyBase.Item(index), INode)
+            End Get
+            Set(ByVal value As INode)
+                MyBase.Item(index) = value
+            End Set
+        End Property
+
+        Public Overrides Function GetHashCode() As Integer Implements INodeList.GetHashCode
+            Return MyBase.GetHashCode()
+        End Function
+
+    End Class
+
+    Public Class ElementCollection
+        Inherits NodeList
         Implements IElementCollection
 
         Public Sub New()
@@ -251,23 +270,14 @@ Namespace Mono.WebKit
             End Set
         End Property
 
-        Public Property Node(ByVal index As Integer) As INode Implements INodeList.Item
-            Get
-                Return CType(MyBase.Item(index), INode)
-            End Get
-            Set(ByVal value As INode)
-                MyBase.Item(index) = value
-            End Set
-        End Property
-
-        Public Overrides Function GetHashCode() As Integer Implements IElementCollection.GetHashCode, INodeList.GetHashCode
+        Public Overrides Function GetHashCode() As Integer Implements IElementCollection.GetHashCode
             Return MyBase.GetHashCode()
         End Function
 
     End Class
 
     Public Class AttributeCollection
-        Inherits ArrayList
+        Inherits NodeList
         Implements IAttributeCollection
 
         Public Function Exists(ByVal name As String) As Boolean Implements IAttributeCollection.Exists
@@ -283,16 +293,7 @@ Namespace Mono.WebKit
             End Get
         End Property
 
-        Public Property Node(ByVal index As Integer) As INode Implements INodeList.Item
-            Get
-                Return CType(MyBase.Item(index), INode)
-            End Get
-            Set(ByVal value As INode)
-                MyBase.Item(index) = value
-            End Set
-        End Property
-
-        Public Overrides Function GetHashCode() As Integer Implements IAttributeCollection.GetHashCode, INodeList.GetHashCode
+        Public Overrides Function GetHashCode() As Integer Implements IAttributeCollection.GetHashCode
             Return MyBase.GetHashCode()
         End Function
 
