@@ -323,7 +323,7 @@ Partial Public Class frmMain
                 Dim wres As HttpWebResponse = wr.GetResponse
                 Dim ficher As Stream = wres.GetResponseStream
                 Dim filesize As Integer = wres.ContentLength
-                Dim data(filesize) As Byte
+                Dim data(filesize - 1) As Byte
 
                 For N = 0 To filesize - 1
                     data(N) = CType(ficher.ReadByte(), Byte)
