@@ -75,6 +75,10 @@ Public Class PageTests
                    f.StopToolStripMenuItem.PerformClick()
                    UI.Pump(Function() False, 300)
                    Assert.Equal(home, web.Url.ToString)
+
+                   ' an address picked in the drop-down opens in the tab
+                   f.ComboBox1.SelectedIndex = f.ComboBox1.Items.IndexOf(one)
+                   UI.WaitFor(Function() web.Url.ToString = one AndAlso web.ReadyState = WebBrowserReadyState.Complete, "the picked address")
                End Sub)
     End Sub
 
