@@ -11,15 +11,12 @@ Public Class ImpotExport
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then ExportFavorites(SaveFileDialog1.FileName)
     End Sub
 
-    ' Blank lines and favorites already stored are skipped; each new one also joins the
-    ' Favorites drop-down, in step with the settings
+    ' Blank lines and favorites already stored are skipped; each new one is added as Add to
+    ' Favorites adds it
     Sub ImportFavorites(ByVal fileName As String)
         For Each line As String In File.ReadAllLines(fileName)
             Dim url As String = line.Trim()
-            If url <> "" AndAlso Not My.Settings.Favorites_Menu.Contains(url) Then
-                My.Settings.Favorites_Menu.Add(url)
-                frmMain.tsBtnFavorites.DropDownItems.Add(url)
-            End If
+            If Not My.Settings.Favorites_Menu.Contains(url) Then frmMain.AddFavorite(url)
         Next
     End Sub
 

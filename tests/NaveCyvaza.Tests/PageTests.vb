@@ -1,5 +1,3 @@
-Imports Microsoft.Win32
-
 ' J2 and J3: opening an address and moving through pages.
 Public Class PageTests
 
@@ -53,9 +51,7 @@ Public Class PageTests
                    Dim one = UI.PageFile("one.html", "<html><head><title>One</title></head></html>")
                    Dim two = UI.PageFile("two.html", "<html><head><title>Two</title></head></html>")
                    Dim home = UI.PageFile("home.html", "<html><head><title>Home</title></head></html>")
-                   Using key = Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\Main")
-                       key.SetValue("Start Page", home)
-                   End Using
+                   UI.SetStartPage(home)
                    Dim f = UI.Main()
                    Dim web = UI.Page(f)
                    f.ComboBox1.Text = one

@@ -1,19 +1,11 @@
-Imports Microsoft.Win32
-
 ' J4 and J5: tabs and windows.
 Public Class TabTests
-
-    Private Shared Sub SetStartPage(ByVal address As String)
-        Using key = Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\Main")
-            key.SetValue("Start Page", address)
-        End Using
-    End Sub
 
     <Fact>
     Public Sub TabsAddCloseAndFollowTheTable()
         UI.Run(Sub()
                    Dim home = UI.PageFile("tabhome.html", "<html><head><title>Tab Home</title></head></html>")
-                   SetStartPage(home)
+                   UI.SetStartPage(home)
                    Dim f = UI.Main()
                    ' widths the first commit's table gives for 2 to 13 tabs
                    Dim widths = {250, 250, 250, 200, 165, 140, 125, 110, 100, 90, 80, 80}

@@ -104,6 +104,13 @@ Public Module UI
         Return DirectCast(f.TabControl1.SelectedTab.Controls(0), WebBrowser)
     End Function
 
+    ''' <summary>The user's start page, where Internet Explorer keeps it in Mono's registry.</summary>
+    Public Sub SetStartPage(ByVal address As String)
+        Using key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\Main")
+            key.SetValue("Start Page", address)
+        End Using
+    End Sub
+
     ''' <summary>Writes a page file and returns its address.</summary>
     Public Function PageFile(ByVal name As String, ByVal html As String) As String
         Dim dir As String = Path.Combine(Path.GetTempPath(), "navecyvaza-tests")
