@@ -13,9 +13,7 @@ Public Class StartTests
                    Assert.Equal("http://127.0.0.1/last", f.ComboBox1.Text)
                    Assert.Contains("http://127.0.0.1/last", f.ComboBox1.AutoCompleteCustomSource.Cast(Of String)())
                    Assert.Contains("kept query", f.Search.AutoCompleteCustomSource.Cast(Of String)())
-                   ' Mono scales the window by its fonts after the size is set
-                   Assert.InRange(f.Width, 1300, 1600)
-                   Assert.InRange(f.Height, 700, 800)
+                   Assert.Equal(New Size(1300, 700), f.Size)
                    f.AddTab()
                    Dim question As String = ""
                    UI.Answer("No", asked:=Sub(q) question = q)

@@ -28,7 +28,7 @@ Public Module UI
         If host Is Nothing Then StartWindowThread()
         host.Invoke(Sub()
                         Try
-                            My.Settings.Reset()
+                            FreshSettings()
                             body()
                         Catch ex As Exception
                             failure = ex
@@ -40,6 +40,17 @@ Public Module UI
                         End Try
                     End Sub)
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ' The settings as on a fresh home: no saved file, so every value is its default
+    Private Sub FreshSettings()
+        Dim data As String = Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)).FullName
+        For Each company As String In Directory.GetDirectories(data)
+            For Each folder As String In Directory.GetDirectories(company, "NaveCyvaza.Tests*")
+                Directory.Delete(folder, True)
+            Next
+        Next
+        My.Settings.Reload()
     End Sub
 
     ''' <summary>The main window as the program starts it, shown.</summary>
