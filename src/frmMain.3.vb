@@ -289,6 +289,7 @@ Partial Public Class frmMain
         On Error Resume Next ' For Code Error Prevenction
         ' Default code for TabControl1
         Dim web As WebBrowser = DirectCast(tabscheda.Controls(0), WebBrowser)
+        CurrentDocument = web.Document
 
     End Sub ' Set Ui For my TabControl1
 

@@ -61,17 +61,26 @@ Namespace System.Windows.Forms
             End If
         End Sub
 
-        ' A click on a tab's closer closes that tab; the last tab stays.
+        ' A click on a tab's closer closes that tab and its browser, as the program's Close Tab does;
+        ' the last tab stays. A click on the strip's scroll arrows, or where a tab scrolled out of view
+        ' was, closes nothing.
         Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
             MyBase.OnMouseClick(e)
             If Not DisplayStyleProvider.ShowTabCloser OrElse TabCount <= 1 Then Return
-            For i As Integer = 0 To TabCount - 1
+            If Strip("ShowSlider", False) AndAlso (Strip("LeftScrollButtonArea", Rectangle.Empty).Contains(e.Location) OrElse Strip("RightScrollButtonArea", Rectangle.Empty).Contains(e.Location)) Then Return
+            For i As Integer = Strip("SliderPos", 0) To TabCount - 1
                 If GetTabCloserRect(i).Contains(e.Location) Then
-                    TabPages.RemoveAt(i)
+                    TabPages(i).Dispose()
                     Return
                 End If
             Next
         End Sub
+
+        ' Mono's tab strip scrolls with arrows of its own and keeps their place in members it hides
+        Private Function Strip(Of T)(ByVal name As String, ByVal otherwise As T) As T
+            Dim member As Reflection.PropertyInfo = GetType(TabControl).GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Return If(member Is Nothing, otherwise, CType(member.GetValue(Me, Nothing), T))
+        End Function
 
     End Class
 

@@ -1,20 +1,13 @@
 ' J8, J9 and J10: links, page commands, editing and viewing.
 Public Class PageCommandTests
 
-    Private Shared Sub LoadPage(ByVal f As frmMain, ByVal address As String)
-        Dim web = UI.Page(f)
-        web.Navigate(address)
-        UI.WaitFor(Function() web.Url IsNot Nothing AndAlso web.Url.ToString = address AndAlso web.ReadyState = WebBrowserReadyState.Complete, address)
-        UI.Pump(Function() False, 100)
-    End Sub
-
     <Fact>
     Public Sub LinkItemsOpenTheLinkUnderThePointer()
         UI.Run(Sub()
                    Dim page = UI.PageFile("links.html", "<html><head><title>Links</title></head><body><a href=""target.html"">t</a></body></html>")
                    Dim target = UI.PageFile("target.html", "<html><head><title>Target</title></head></html>")
                    Dim f = UI.Main()
-                   LoadPage(f, page)
+                   UI.LoadPage(f, page)
                    Dim href = GetType(frmMain).GetField("Href", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
                    ' with no link under the pointer the menu offers no link items
@@ -73,7 +66,7 @@ Public Class PageCommandTests
         UI.Run(Sub()
                    Dim page = UI.PageFile("view.html", "<html><head><title>View</title></head><body>text</body></html>")
                    Dim f = UI.Main()
-                   LoadPage(f, page)
+                   UI.LoadPage(f, page)
                    Dim body = UI.Page(f).Document.Body
 
                    f.tsMnuLargestText.PerformClick()

@@ -51,6 +51,48 @@ Public Class TabTests
                End Sub)
     End Sub
 
+    ' A press and release at a point of the tab strip, as the user's
+    Private Shared Sub ClickStrip(ByVal strip As TabControl, ByVal at As Rectangle)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, at.X + at.Width \ 2, at.Y + at.Height \ 2, 0)
+        For Each name In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(strip, {e})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub TheCloserClosesItsTabAndBrowserAndAnEarlierTabHandsOnItsPage()
+        UI.Run(Sub()
+                   Dim f = UI.Main()
+                   UI.LoadPage(f, UI.PageFile("first.html", "<html><head><title>First</title></head></html>"))
+                   Dim first = UI.Page(f)
+                   For i = 2 To 9
+                       f.AddTab()
+                   Next
+                   Dim tabs = f.TabControl1
+                   UI.WaitFor(Function() UI.Page(f).ReadyState = WebBrowserReadyState.Complete, "the last tab's page")
+
+                   tabs.SelectedIndex = 0
+                   Dim current = GetType(frmMain).GetProperty("CurrentDocument", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+                   Assert.Equal(first.Document, current.GetValue(f))
+
+                   ' the strip's scroll arrows scroll and close nothing
+                   tabs.SelectedIndex = 8
+                   Dim arrow = CType(GetType(TabControl).GetProperty("LeftScrollButtonArea", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(tabs), Rectangle)
+                   ClickStrip(tabs, arrow)
+                   ClickStrip(tabs, arrow)
+                   Assert.Equal(9, tabs.TabCount)
+
+                   ' a tab in view, left of the arrows
+                   Dim shown = Enumerable.Range(0, 9).First(Function(i) tabs.GetTabRect(i).X >= 0 AndAlso tabs.GetTabCloserRect(i).Right < arrow.Left)
+                   Dim closed = tabs.TabPages(shown)
+                   Dim browser = closed.Controls(0)
+                   ClickStrip(tabs, tabs.GetTabCloserRect(shown))
+                   Assert.Equal(8, tabs.TabCount)
+                   Assert.True(closed.IsDisposed AndAlso browser.IsDisposed)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub WindowsTrayFullScreenAndExit()
         UI.Run(Sub()
@@ -67,6 +109,12 @@ Public Class TabTests
 
                    f.NewWindowToolStripMenuItem.PerformClick()
                    Assert.Equal(2, Application.OpenForms.OfType(Of frmMain).Count())
+                   ' closing the new window takes its tray icon away
+                   Dim window = Application.OpenForms.OfType(Of frmMain).Single(Function(w) w IsNot f)
+                   Dim iconGone = False
+                   AddHandler window.NotifyIcon1.Disposed, Sub() iconGone = True
+                   window.Close()
+                   UI.WaitFor(Function() iconGone, "the closed window's tray icon to go")
 
                    f.MinimizeToTrayToolStripMenuItem.PerformClick()
                    Assert.False(f.Visible)

@@ -115,6 +115,14 @@ Public Module UI
         Return DirectCast(f.TabControl1.SelectedTab.Controls(0), WebBrowser)
     End Function
 
+    ''' <summary>Opens the address in the selected tab and waits until the page is there.</summary>
+    Public Sub LoadPage(ByVal f As frmMain, ByVal address As String)
+        Dim web = Page(f)
+        web.Navigate(address)
+        WaitFor(Function() web.Url IsNot Nothing AndAlso web.Url.ToString = address AndAlso web.ReadyState = WebBrowserReadyState.Complete, address)
+        Pump(Function() False, 100)
+    End Sub
+
     ''' <summary>The user's start page, where Internet Explorer keeps it in Mono's registry.</summary>
     Public Sub SetStartPage(ByVal address As String)
         Using key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\Main")
