@@ -13,9 +13,7 @@ Public Class FavoritesTests
                    Dim page = UI.PageFile("fav.html", "<html><head><title>Fav</title></head></html>")
                    Dim custom = UI.PageFile("custom.html", "<html><head><title>Custom</title></head></html>")
                    Dim f = UI.Main()
-                   Dim web = UI.Page(f)
-                   web.Navigate(page)
-                   UI.WaitFor(Function() web.Url.ToString = page AndAlso web.ReadyState = WebBrowserReadyState.Complete, "the page")
+                   UI.LoadPage(f, page)
                    f.tsMnuAddFavorites.PerformClick()
                    UI.Answer("OK", text:=custom)
                    f.tsMnuManualAdd.PerformClick()
@@ -28,7 +26,7 @@ Public Class FavoritesTests
                    f.Dispose()
                    My.MyProject.Forms.frmMain = Nothing
                    f = UI.Main()
-                   web = UI.Page(f)
+                   Dim web = UI.Page(f)
                    Assert.Equal({page, custom}, Listed(f))
 
                    f.tsBtnFavorites.DropDownItems(FixedItems + 1).PerformClick()
