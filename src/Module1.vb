@@ -1,16 +1,17 @@
 Module Module1
 
     ''' <summary>
-    ''' Reads the selected tab, not sender, so any tab finishing a load updates the active one.
+    ''' Titles the tab of the browser that finished the load (sender), selected or not; the address
+    ''' box shows the selected tab's address.
     ''' </summary>
     Sub Web_loading(ByVal sender As Object, ByVal e As WebBrowserDocumentCompletedEventArgs)
 
         ' A failing line, such as with no tab selected, is skipped.
         On Error Resume Next
-        frmMain.TabControl1.SelectedTab.Text = CType(frmMain.TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentTitle
+        CType(sender, WebBrowser).Parent.Text = CType(sender, WebBrowser).DocumentTitle
         frmMain.ComboBox1.Text = CType(frmMain.TabControl1.SelectedTab.Controls(0), WebBrowser).Url.ToString()
-        frmMain.ComboBox1.Items.Add(CType(frmMain.TabControl1.SelectedTab.Controls(0), WebBrowser).Url.ToString())
-        Dim navInstance As WebBrowser = CType(frmMain.TabControl1.SelectedTab.Controls(0), WebBrowser)
+        frmMain.ComboBox1.Items.Add(CType(sender, WebBrowser).Url.ToString())
+        Dim navInstance As WebBrowser = CType(sender, WebBrowser)
         navInstance.ScriptErrorsSuppressed = True
         Return
     End Sub

@@ -110,8 +110,10 @@ Public Class frmFavorites
             Dim S As Integer = lstFavorites.SelectedIndex - 1
             If S >= 0 Then
                 lstFavorites.Items.Insert(S, lstFavorites.SelectedItem)
-                lstFavorites.Items.RemoveAt(lstFavorites.SelectedIndex)
+                ' The moved item's old place, one further on for the insert
+                lstFavorites.Items.RemoveAt(S + 2)
                 lstFavorites.SelectedIndex = S
+                MoveInStep(S)
             End If
         End If
         My.Settings.Save()
@@ -125,9 +127,20 @@ Public Class frmFavorites
                 lstFavorites.Items.Insert(S + 1, lstFavorites.SelectedItem)
                 lstFavorites.Items.RemoveAt(lstFavorites.SelectedIndex)
                 lstFavorites.SelectedIndex = S
+                MoveInStep(S - 1)
             End If
         End If
         My.Settings.Save()
+    End Sub
+
+    ' The settings and the dropdown take the list's new order at index and index + 1, so that a list
+    ' index still addresses the same entry in all three
+    Private Sub MoveInStep(ByVal index As Integer)
+        On Error Resume Next
+        For i As Integer = index To index + 1
+            My.Settings.Favorites_Menu(i) = lstFavorites.Items(i)
+            frmMain.tsBtnFavorites.DropDownItems(i + 7).Text = lstFavorites.Items(i)
+        Next
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

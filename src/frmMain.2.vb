@@ -8,8 +8,8 @@ Partial Public Class frmMain
     Private WithEvents m_settings As My.MySettings
     Private WithEvents CurrentDocument As HtmlDocument
     ''' <summary>
-    ''' This and the handlers below read from the selected tab, not from sender. Controls(0) of that
-    ''' tab must be its WebBrowser, or the cast throws.
+    ''' This and the handlers below, but for Web_loading, read from the selected tab, not from
+    ''' sender. Controls(0) of that tab must be its WebBrowser, or the cast throws.
     ''' </summary>
     Private Sub web_DocumentTitleChanged(ByVal sender As Object, ByVal e As EventArgs)
 
@@ -27,9 +27,14 @@ Partial Public Class frmMain
 
     Private Sub web_Navigating(ByVal sender As Object, ByVal e As WebBrowserNavigatingEventArgs)
 
+        ' Removed first, so that the browser keeps a single subscription
+        RemoveHandler CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigating, AddressOf webBrowse_Navigating
         AddHandler CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigating, AddressOf webBrowse_Navigating
 
-        Me.ComboBox1.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Url.AbsoluteUri
+        ' The address being opened is shown, which is no pick from the drop-down to open again
+        RemoveHandler ComboBox1.SelectedIndexChanged, AddressOf ComboBox1_SelectedIndexChanged
+        Me.ComboBox1.Text = e.Url.AbsoluteUri
+        AddHandler ComboBox1.SelectedIndexChanged, AddressOf ComboBox1_SelectedIndexChanged
     End Sub
 
 
@@ -54,13 +59,15 @@ Partial Public Class frmMain
         ' Any failing step, such as a Nothing Url, is skipped and the remaining steps still run.
         On Error Resume Next
 
-        TabControl1.SelectedTab.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentTitle
+        ' The tab whose browser completed the page takes its title, selected or not.
+        CType(sender, WebBrowser).Parent.Text = CType(sender, WebBrowser).DocumentTitle
 
+        ' The address box shows the selected tab's address.
         ComboBox1.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Url.ToString
         ' Adds an item for every completed document, so a page visited twice appears twice.
-        ComboBox1.Items.Add(CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Url.ToString)
+        ComboBox1.Items.Add(CType(sender, WebBrowser).Url.ToString)
 
-        CType(TabControl1.SelectedTab.Controls(0), WebBrowser).ScriptErrorsSuppressed = True
+        CType(sender, WebBrowser).ScriptErrorsSuppressed = True
 
     End Sub
 
@@ -102,7 +109,13 @@ Partial Public Class frmMain
 
         End While
 
-        ' Basic Web Control Events:
+        ' Basic Web Control Events, each removed before it is added, as Done is below:
+        RemoveHandler CType(TabControl1.SelectedTab.Controls(0), WebBrowser).ProgressChanged, AddressOf Me.web_ProgressChanged
+        RemoveHandler CType(TabControl1.SelectedTab.Controls(0), WebBrowser).StatusTextChanged, AddressOf Me.web_StatusTextChanged
+        RemoveHandler CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigated, AddressOf Me.web_Navigated
+        RemoveHandler CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigating, AddressOf Me.web_Navigating
+        RemoveHandler CType(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentTitleChanged, AddressOf Me.web_DocumentTitleChanged
+        RemoveHandler CType(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentCompleted, AddressOf Me.Web_loading
         AddHandler CType(TabControl1.SelectedTab.Controls(0), WebBrowser).ProgressChanged, AddressOf Me.web_ProgressChanged
         AddHandler CType(TabControl1.SelectedTab.Controls(0), WebBrowser).StatusTextChanged, AddressOf Me.web_StatusTextChanged
         AddHandler CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigated, AddressOf Me.web_Navigated
@@ -155,6 +168,7 @@ Partial Public Class frmMain
 
         root = Registry.LocalMachine.OpenSubKey("SOFTWARE\Clients\StartMenuInternet")
         subKey = CStr(root.GetValue(""))
+        root.Close()
 
         ' Create some program handler in HKEY_Classes_Root
         Try

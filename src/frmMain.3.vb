@@ -36,10 +36,9 @@ Partial Public Class frmMain
 
         On Error Resume Next ' For Code Error Prevenction
 
-        ' Uses the first control of the selected page, not the page just added (e.Control). If
-        ' that lookup fails, On Error Resume Next skips the AddHandler as well and the sizing
-        ' below still runs.
-        Dim browse As WebBrowser = TabControl1.SelectedTab.Controls.Item(0) ' Load The First WebBrowser
+        ' Uses the first control of the page just added (e.Control). If that lookup fails, On
+        ' Error Resume Next skips the AddHandler as well and the sizing below still runs.
+        Dim browse As WebBrowser = e.Control.Controls.Item(0) ' Load The First WebBrowser
         AddHandler browse.DocumentCompleted, AddressOf Me.Done 'Add Handler
         ' Default code For Tab Position And Size
         If TabControl1.TabCount <= 4 Then
@@ -184,6 +183,7 @@ Partial Public Class frmMain
             Dim lgb As New System.Drawing.Drawing2D.LinearGradientBrush(r, Color.White, Color.LightBlue, LinearGradientMode.Vertical)
 
             e.Graphics.FillRectangle(lgb, r)
+            lgb.Dispose()
 
 
         Else ' If This Tab is not selected
@@ -192,6 +192,7 @@ Partial Public Class frmMain
             ' lgb is a linearGradientBrush , this brush is responsible for drwing The Tab's
             Dim lgb As New System.Drawing.Drawing2D.LinearGradientBrush(r, Color.White, Color.LightGreen, LinearGradientMode.Vertical)
             e.Graphics.FillRectangle(lgb, r)
+            lgb.Dispose()
 
         End If
 
@@ -203,6 +204,7 @@ Partial Public Class frmMain
 
                 Dim imgIcon As New Bitmap(imlTabIcon.Images(TabControl1.TabPages(e.Index).ImageKey))
                 e.Graphics.DrawImage(imgIcon, New Point(r.X + 1, r.Y + 1))
+                imgIcon.Dispose()
 
             End If
         End If
@@ -256,10 +258,13 @@ Partial Public Class frmMain
             ' Default code for TabControl
 
             RemoveHandler DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).NewWindow, AddressOf Me.webBrowse_NewWindow
-            ' Removing before adding keeps these three handlers from being attached more than once
+            ' Removing before adding keeps these handlers from being attached more than once
             ' when the last page is selected again.
             RemoveHandler DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigating, AddressOf Me.webBrowse_Navigating
             RemoveHandler DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentCompleted, AddressOf Me.webBrowse_DocumentCompleted
+            RemoveHandler DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).ProgressChanged, AddressOf Me.Loading
+            RemoveHandler DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentCompleted, AddressOf Me.Web_loading
+            RemoveHandler DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentCompleted, AddressOf Me.Done
 
             AddHandler DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).NewWindow, AddressOf Me.webBrowse_NewWindow
             AddHandler DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigating, AddressOf Me.webBrowse_Navigating
@@ -269,7 +274,6 @@ Partial Public Class frmMain
             AddHandler DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentCompleted, AddressOf Me.Web_loading
             AddHandler DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentCompleted, AddressOf Me.Done
 
-            AddHandler DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigating, AddressOf Me.webBrowse_Navigating
             ' Default code for TabControl
 
         Else
@@ -309,6 +313,7 @@ Partial Public Class frmMain
         Dim Cont As Integer
         Dim src As String
         Dim imgcount As HtmlElementCollection
+        Dim failed As Integer
 
         imgcount = DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Document.GetElementsByTagName("img")
         Cont =
@@ -318,30 +323,47 @@ Partial Public Class frmMain
         fol = New FolderBrowserDialog
         If fol.ShowDialog = DialogResult.OK Then
             For Each elemento As HtmlElement In imgcount
+                ' Err tells, below, whether this image was read whole
+                Err.Clear()
                 src = elemento.GetAttribute("src").ToString
 
                 Dim wr As WebRequest = WebRequest.Create(src)
                 Dim wres As HttpWebResponse = wr.GetResponse
                 Dim ficher As Stream = wres.GetResponseStream
                 Dim filesize As Integer = wres.ContentLength
+                ' With no length given, the image is read to its end first
+                If filesize < 0 Then
+                    Dim whole As New MemoryStream
+                    ficher.CopyTo(whole)
+                    whole.Position = 0
+                    ficher = whole
+                    filesize = CInt(whole.Length)
+                End If
                 Dim data(filesize - 1) As Byte
 
                 For N = 0 To filesize - 1
                     data(N) = CType(ficher.ReadByte(), Byte)
+                    ' A failed request or read ends the image here, before DoEvents' handlers clear Err
+                    If Err.Number <> 0 Then Exit For
                     ' DoEvents after every byte keeps the form responsive during a download. It
                     ' also lets other clicks, such as tab changes, run before the loop finishes.
                     Application.DoEvents()
                 Next
                 ' Files are numbered in page order from 1 (img1.jpg, img2.jpg, ...) and always get
                 ' .jpg, whatever the image's real format. File.Create overwrites an existing file
-                ' with the same name.
-                Using fs As FileStream = File.Create(fol.SelectedPath & "/img" & I.ToString & ".jpg")
-                    fs.Write(data, 0, data.Length)
-                End Using
+                ' with the same name. An image that could not be read whole is not written.
+                If Err.Number <> 0 Then
+                    failed += 1
+                Else
+                    Using fs As FileStream = File.Create(fol.SelectedPath & "/img" & I.ToString & ".jpg")
+                        fs.Write(data, 0, data.Length)
+                    End Using
+                End If
                 I += 1
 
                 wres.Close()
             Next
+            If failed > 0 Then MessageBox.Show(failed & " of " & Cont & " images could not be saved.", "Nave Cyvaza")
         End If
 
     End Sub
@@ -393,7 +415,7 @@ Partial Public Class frmMain
         ' and settings lines are.
         On Error Resume Next 'For code Error Prevenction
 
-        DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.facebook.com/search.php?q=" + Search.Text)
+        DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.facebook.com/search.php?q=" + Uri.EscapeDataString(Search.Text))
         Search.WatermarkImage = My.Resources.facebook
         Search.WatermarkText = " Search With Facebook"
         ' The query is appended to txt1 on every click, duplicates included.
@@ -417,7 +439,7 @@ Partial Public Class frmMain
 
     'Btn For Help Cyvaza Browser
     Private Sub CyvazaHelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CyvazaHelpToolStripMenuItem.Click
-        SendKeys.Send("(F11)")
+        SendKeys.Send("{F11}")
         ' The help file must sit in the executable's folder under this exact name.
         Help.ShowHelp(Me, Path.GetDirectoryName(Application.ExecutablePath) & "\Cyvaza Help.chm")
     End Sub
@@ -437,92 +459,92 @@ Partial Public Class frmMain
             ' procedure, so whichever branch runs first turns error skipping on for all later
             ' ones.
             On Error Resume Next 'For code Error Prevenction
-            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.google.com/search?hl=en&q=" + Search.Text)
+            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.google.com/search?hl=en&q=" + Uri.EscapeDataString(Search.Text))
             ' google 
         End If
 
         If AskToolStripMenuItem1.Checked Then
             On Error Resume Next 'For code Error Prevenction
-            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.ask.com/web?q=" + Search.Text)
+            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.ask.com/web?q=" + Uri.EscapeDataString(Search.Text))
             ' ask
         End If
 
         If BingToolStripMenuItem.Checked Then
             On Error Resume Next 'For code Error Prevenction
-            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://search.live.com/results.aspx?q=" + Search.Text)
+            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://search.live.com/results.aspx?q=" + Uri.EscapeDataString(Search.Text))
             ' bing
         End If
 
         If BaiduToolStripMenuItem1.Checked Then
             On Error Resume Next 'For code Error Prevenction
-            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.baidu.com/s?wd=" + Search.Text)
+            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.baidu.com/s?wd=" + Uri.EscapeDataString(Search.Text))
             ' baidu
         End If
 
         If CnetToolStripMenuItem.Checked Then
             On Error Resume Next 'For code Error Prevenction
-            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://download.cnet.com/1770-20_4-0.html?searchtype=downloads&query=" + Search.Text)
+            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://download.cnet.com/1770-20_4-0.html?searchtype=downloads&query=" + Uri.EscapeDataString(Search.Text))
             ' Cnet
         End If
 
         If CrawlerToolStripMenuItem.Checked Then
             On Error Resume Next 'For code Error Prevenction
-            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.crawler.com/search/results.aspx?w=web&pts=1&tbid=60001&q=" + Search.Text)
+            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.crawler.com/search/results.aspx?w=web&pts=1&tbid=60001&q=" + Uri.EscapeDataString(Search.Text))
             ' Crawler
         End If
 
         If DuckDuckGoToolStripMenuItem.Checked Then
             On Error Resume Next 'For code Error Prevenction
-            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://duckduckgo.com/?q=" + Search.Text)
+            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://duckduckgo.com/?q=" + Uri.EscapeDataString(Search.Text))
             ' Duck Duck GO
         End If
 
         If FaceBookToolStripMenuItem.Checked Then
             On Error Resume Next 'For code Error Prevenction
-            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.facebook.com/search.php?q=" + Search.Text)
+            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.facebook.com/search.php?q=" + Uri.EscapeDataString(Search.Text))
             ' Facebook
         End If
 
         If LycosToolStripMenuItem.Checked Then
             On Error Resume Next 'For code Error Prevenction
-            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://search.lycos.com/?src=ie&tab=web&query=" + Search.Text)
+            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://search.lycos.com/?src=ie&tab=web&query=" + Uri.EscapeDataString(Search.Text))
             ' Lycos
         End If
 
         If PlayboyToolStripMenuItem1.Checked Then
             On Error Resume Next 'For code Error Prevenction
-            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.playboy.com/search?s=" + Search.Text)
+            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.playboy.com/search?s=" + Uri.EscapeDataString(Search.Text))
             ' Playboy
         End If
 
         If SoftpediaToolStripMenuItem.Checked Then
             On Error Resume Next 'For code Error Prevenction
-            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.softpedia.com/dyn-search.php?search_term=" + Search.Text)
+            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.softpedia.com/dyn-search.php?search_term=" + Uri.EscapeDataString(Search.Text))
             ' Soft pedia
         End If
 
         If TwitterToolStripMenuItem1.Checked Then
             On Error Resume Next 'For code Error Prevenction
-            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://twitter.com/#search?q=" + Search.Text)
+            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://twitter.com/#search?q=" + Uri.EscapeDataString(Search.Text))
             ' twitter
         End If
 
         If YahooToolStripMenuItem1.Checked Then
             On Error Resume Next 'For code Error Prevenction
-            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://search.yahoo.com/search?p=" + Search.Text)
+            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://search.yahoo.com/search?p=" + Uri.EscapeDataString(Search.Text))
             ' Yahoo
         End If
 
         If YouTubeToolStripMenuItem1.Checked Then
             On Error Resume Next 'For code Error Prevenction
-            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.youtube.com/results?search_query=" + Search.Text)
+            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.youtube.com/results?search_query=" + Uri.EscapeDataString(Search.Text))
             ' YouTube
         End If
 
         If WikipediaToolStripMenuItem1.Checked Then
             On Error Resume Next 'For code Error Prevenction
 
-            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.wikipedia.org/search-redirect.php?language=en&search=" + Search.Text)
+            DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.wikipedia.org/search-redirect.php?language=en&search=" + Uri.EscapeDataString(Search.Text))
             ' wikipedia
         End If
 

@@ -540,7 +540,6 @@ Partial Class frmMain
         '
         Me.ToolsToolStripMenuItem.Image = CType(resources.GetObject("ToolsToolStripMenuItem.Image"), System.Drawing.Image)
         Me.ToolsToolStripMenuItem.Name = "ToolsToolStripMenuItem"
-        Me.ToolsToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
         Me.ToolsToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.ToolsToolStripMenuItem.Text = "Settings"
         '
@@ -1052,7 +1051,6 @@ Partial Class frmMain
         '
         Me.SettingsToolStripMenuItem.Image = CType(resources.GetObject("SettingsToolStripMenuItem.Image"), System.Drawing.Image)
         Me.SettingsToolStripMenuItem.Name = "SettingsToolStripMenuItem"
-        Me.SettingsToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
         Me.SettingsToolStripMenuItem.Size = New System.Drawing.Size(230, 22)
         Me.SettingsToolStripMenuItem.Text = "Settings"
         '
@@ -1699,7 +1697,7 @@ Partial Class frmMain
         Me.Location = My.MySettings.Default.FormLocation
         Me.MainMenuStrip = Me.mnu
         Me.Name = "frmMain"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Tag = ""
         Me.ts.ResumeLayout(False)
         Me.ts.PerformLayout()

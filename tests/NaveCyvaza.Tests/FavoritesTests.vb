@@ -57,10 +57,17 @@ Public Class FavoritesTests
                    Dim f = UI.Main()
                    Dim edit = My.MyProject.Forms.frmFavorites
                    edit.Show()
+                   ' moved up, then down (the hidden menu items), in all three
+                   edit.lstFavorites.SelectedIndex = 2
+                   edit.MoveUpToolStripMenuItem.PerformClick()
+                   edit.lstFavorites.SelectedIndex = 0
+                   edit.MoveDownToolStripMenuItem.PerformClick()
+                   Assert.Equal({"http://127.0.0.1/3", "http://127.0.0.1/1", "http://127.0.0.1/2"}, Listed(f))
                    edit.lstFavorites.SelectedIndex = 1
                    edit.btnRemove.PerformClick()
-                   Assert.Equal({"http://127.0.0.1/1", "http://127.0.0.1/3"}, Listed(f))
-                   Assert.Equal({"http://127.0.0.1/1", "http://127.0.0.1/3"}, edit.lstFavorites.Items.Cast(Of String).ToArray())
+                   Assert.Equal({"http://127.0.0.1/3", "http://127.0.0.1/2"}, Listed(f))
+                   Assert.Equal({"http://127.0.0.1/3", "http://127.0.0.1/2"}, edit.lstFavorites.Items.Cast(Of String).ToArray())
+                   Assert.Equal({"http://127.0.0.1/3", "http://127.0.0.1/2"}, My.Settings.Favorites_Menu.Cast(Of String).ToArray())
 
                    UI.Answer("Yes")
                    edit.btnRemoveAll.PerformClick()

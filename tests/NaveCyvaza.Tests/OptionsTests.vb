@@ -8,6 +8,13 @@ Public Class OptionsTests
         UI.Run(Sub()
                    Dim f = UI.Main()
 
+                   ' the usual cut keys, pressed in the address box or the page, are left to it: no Settings
+                   For Each target As Control In New Control() {f.ComboBox1.ComboBox, UI.Page(f)}
+                       Dim key = Message.Create(target.Handle, &H100, New IntPtr(Keys.X), IntPtr.Zero)
+                       Assert.False(GetType(Control).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {key, Keys.Control Or Keys.X}))
+                   Next
+                   Assert.False(My.MyProject.Forms.FormOptions.Visible)
+
                    f.SettingsToolStripMenuItem.PerformClick()
                    Dim options = My.MyProject.Forms.FormOptions
                    Assert.True(options.Visible)

@@ -34,6 +34,27 @@ Public Class PageCommandTests
     End Sub
 
     <Fact>
+    Public Sub SaveAllImageWritesTheImagesReadWholeAndTellsOfTheOthers()
+        UI.Run(Sub()
+                   Using proxy As New Proxy()
+                       Dim page = UI.PageFile("images.html", "<html><head><title>Images</title></head><body><img src=""http://nave.test/one.png""><img src=""missing.png""><img src=""http://nave.test/three.png""></body></html>")
+                       Dim folder = Path.Combine(Path.GetTempPath(), "navecyvaza-tests", "images")
+                       If Directory.Exists(folder) Then Directory.Delete(folder, True)
+                       Directory.CreateDirectory(folder)
+                       Dim f = UI.Main()
+                       UI.LoadPage(f, page)
+                       Dim told As String = ""
+                       UI.ChooseFolder(folder, Sub() UI.Answer("OK", asked:=Sub(q) told = q))
+                       f.SaveImageAsToolStripMenuItem1.PerformClick()
+                       UI.WaitFor(Function() told <> "", "the notice")
+                       Assert.Contains("1 of 3 images could not be saved", told)
+                       Assert.Equal({"img1.jpg", "img3.jpg"}, Directory.GetFiles(folder).Select(Function(file) Path.GetFileName(file)).OrderBy(Function(n) n).ToArray())
+                       Assert.Equal("<html><head><title>http://nave.test/three.png</title></head></html>", File.ReadAllText(Path.Combine(folder, "img3.jpg")))
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub OpenSaveAsAndSourceCode()
         UI.Run(Sub()
                    Dim html = "<html><head><title>Saved</title></head><body>saved page</body></html>"

@@ -19,8 +19,12 @@ Public Class PageTests
                    Dim f = UI.Main()
                    Dim file = UI.PageFile("j2.html", "<!DOCTYPE html><html><head><title>Typed Page</title></head><body>j2</body></html>")
                    Dim path = New Uri(file).LocalPath
+                   ' while the page opens, the address box shows where it goes
+                   Dim shown As String = Nothing
+                   AddHandler UI.Page(f).Navigating, Sub() shown = f.ComboBox1.Text
                    Type(f, path)
                    UI.WaitFor(Function() f.TabControl1.SelectedTab.Text = "Typed Page", "the tab caption")
+                   Assert.Equal(file, shown)
                    Assert.Equal("Status: Done", f.sbStatus.Text)
                    Assert.Equal("Encryption: Insecure", f.sbEncryption.Text)
                    Assert.Equal(1, f.ComboBox1.Items.Cast(Of String).Count(Function(i) i = path))

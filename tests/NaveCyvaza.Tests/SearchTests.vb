@@ -24,6 +24,11 @@ Public Class SearchTests
                        UI.WaitFor(Function() web.Url.ToString.EndsWith("search=cyvaza") AndAlso web.ReadyState = WebBrowserReadyState.Complete, "the second search")
                        Assert.Contains("http://www.wikipedia.org/search-redirect.php?language=en&search=cyvaza", proxy.Asked)
 
+                       ' the query's own ampersand, hash and plus reach the engine as they are
+                       f.Search.Text = "r&b #1+2"
+                       f.ToolStripDropDownButton2.PerformButtonClick()
+                       UI.WaitFor(Function() proxy.Asked.Contains("http://www.wikipedia.org/search-redirect.php?language=en&search=r%26b%20%231%2B2"), "the whole query")
+
                        f.Search.AutoCompleteCustomSource.Add("nave")
                        UI.Answer("Yes")
                        f.DeleteSearchHistoryToolStripMenuItem.PerformClick()

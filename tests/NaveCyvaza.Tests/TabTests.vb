@@ -93,6 +93,52 @@ Public Class TabTests
                End Sub)
     End Sub
 
+    ' How many times the form's handler of that name is attached to the browser's event
+    Private Shared Function Attached(ByVal web As WebBrowser, ByVal eventName As String, ByVal handler As String) As Integer
+        Dim list = CType(GetType(WebBrowser).GetField(eventName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(web), [Delegate])
+        Return If(list Is Nothing, 0, list.GetInvocationList().Count(Function(d) d.Method.Name = handler))
+    End Function
+
+    Private Shared Sub AssertAttachedOnce(ByVal web As WebBrowser)
+        For Each handler In {"Navigating webBrowse_Navigating", "Navigating web_Navigating", "ProgressChanged Loading", "DocumentCompleted Web_loading", "DocumentCompleted Done"}
+            Assert.True(1 = Attached(web, handler.Split(" "c)(0), handler.Split(" "c)(1)), handler)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub EachHandlerRunsOnceAndAPageTitlesTheTabItLoadedIn()
+        UI.Run(Sub()
+                   UI.SetStartPage(UI.PageFile("tabhome.html", "<html><head><title>Tab Home</title></head></html>"))
+                   Dim f = UI.Main()
+                   Dim first = UI.Page(f)
+                   AssertAttachedOnce(first)
+                   Dim one = UI.PageFile("once.html", "<html><head><title>Once</title></head></html>")
+                   UI.LoadPage(f, one)
+                   UI.LoadPage(f, UI.PageFile("twice.html", "<html><head><title>Twice</title></head></html>"))
+                   AssertAttachedOnce(first)
+                   Assert.Equal(1, f.ComboBox1.Items.Cast(Of String).Count(Function(i) i = one))
+
+                   ' a tab added while another is selected, and the last tab selected again
+                   f.AddTab()
+                   Dim second = UI.Page(f)
+                   f.TabControl1.SelectedIndex = 0
+                   f.TabControl1.SelectedIndex = 1
+                   AssertAttachedOnce(first)
+                   AssertAttachedOnce(second)
+
+                   ' a page that finishes behind the selected tab
+                   Dim behind = UI.PageFile("behind.html", "<html><head><title>Behind</title></head></html>")
+                   f.AddTab(behind)
+                   Dim third = UI.Page(f)
+                   f.TabControl1.SelectedIndex = 0
+                   UI.WaitFor(Function() third.Url IsNot Nothing AndAlso third.Url.ToString = behind AndAlso third.ReadyState = WebBrowserReadyState.Complete, "the page behind")
+                   UI.Pump(Function() False, 100)
+                   Assert.Equal({"Twice", "Tab Home", "Behind"}, f.TabControl1.TabPages.Cast(Of TabPage).Select(Function(t) t.Text).ToArray())
+                   Assert.Contains(behind, f.ComboBox1.Items.Cast(Of String))
+                   Assert.Equal(first.Url.ToString, f.ComboBox1.Text)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub WindowsTrayFullScreenAndExit()
         UI.Run(Sub()

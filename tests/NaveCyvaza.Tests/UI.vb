@@ -79,15 +79,41 @@ Public Module UI
     ''' <summary>Answers the next question the program asks (MessageBox or InputBox) with the button
     ''' named, typing the text given first; returns the question's text through the callback.</summary>
     Public Sub Answer(ByVal button As String, Optional ByVal text As String = Nothing, Optional ByVal asked As Action(Of String) = Nothing)
+        OnNextQuestion(Function(f)
+                           Dim b As Button = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(c) c.Text.Replace("&", "") = button)
+                           If b Is Nothing Then Return Nothing
+                           Return Sub()
+                                      If asked IsNot Nothing Then asked(String.Join(" ", AllControls(f).Select(Function(c) c.Text)) & " " & f.Text & " " & MessageText(f))
+                                      If text IsNot Nothing Then AllControls(f).First(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle <> ComboBoxStyle.DropDownList)).Text = text
+                                      b.PerformClick()
+                                  End Sub
+                       End Function)
+    End Sub
+
+    ''' <summary>Chooses the folder given in the next folder dialog, then runs what comes next.</summary>
+    Public Sub ChooseFolder(ByVal folder As String, ByVal [next] As Action)
+        OnNextQuestion(Function(f)
+                           Dim tree = AllControls(f).OfType(Of TreeView).FirstOrDefault()
+                           If tree Is Nothing Then Return Nothing
+                           Return Sub()
+                                      ' Mono's dialog keeps each node's folder in a field
+                                      tree.Nodes(0).GetType().GetField("realPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(tree.Nodes(0), folder)
+                                      tree.SelectedNode = tree.Nodes(0)
+                                      AllControls(f).OfType(Of Button).Single(Function(b) b.Text = "OK").PerformClick()
+                                      [next]()
+                                  End Sub
+                       End Function)
+    End Sub
+
+    ' Waits for the first modal window for which answer gives what to do, then does it once
+    Private Sub OnNextQuestion(ByVal answer As Func(Of Form, Action))
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       Dim b As Button = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(c) c.Text.Replace("&", "") = button)
-                                       If f.Modal AndAlso b IsNot Nothing Then
+                                       Dim reply As Action = If(f.Modal, answer(f), Nothing)
+                                       If reply IsNot Nothing Then
                                            timer.Stop()
-                                           If asked IsNot Nothing Then asked(String.Join(" ", AllControls(f).Select(Function(c) c.Text)) & " " & f.Text & " " & MessageText(f))
-                                           If text IsNot Nothing Then AllControls(f).First(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle <> ComboBoxStyle.DropDownList)).Text = text
-                                           b.PerformClick()
+                                           reply()
                                            Return
                                        End If
                                    Next
