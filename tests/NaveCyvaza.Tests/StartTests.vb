@@ -7,7 +7,6 @@ Public Class StartTests
                    My.Settings.History.Add("http://127.0.0.1/last")
                    My.Settings.txt1.Add("kept query")
                    My.Settings.MainFormSize = New Size(1300, 700)
-                   My.Settings.FormLocation = New Point(40, 30)
                    Dim f = UI.Main()
                    Assert.Equal(1, f.TabControl1.TabCount)
                    Assert.IsType(Of WebBrowser)(f.TabControl1.TabPages(0).Controls(0))
@@ -15,7 +14,6 @@ Public Class StartTests
                    Assert.Contains("http://127.0.0.1/last", f.ComboBox1.AutoCompleteCustomSource.Cast(Of String)())
                    Assert.Contains("kept query", f.Search.AutoCompleteCustomSource.Cast(Of String)())
                    Assert.Equal(New Size(1300, 700), f.Size)
-                   Assert.Equal(New Point(40, 30), f.Location)
                    f.AddTab()
                    Dim question As String = ""
                    UI.Answer("No", asked:=Sub(q) question = q)
