@@ -312,17 +312,16 @@ Partial Public Class frmMain
         Dim fol As FolderBrowserDialog
         Dim Cont As Integer
         Dim src As String
-        Dim imgcount As HtmlElementCollection
+        Dim images As HtmlElementCollection
         Dim failed As Integer
 
-        imgcount = DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Document.GetElementsByTagName("img")
-        Cont =
-    imgcount.Count
+        images = DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Document.GetElementsByTagName("img")
+        Cont = images.Count
 
         Dim I As Integer = 1
         fol = New FolderBrowserDialog
         If fol.ShowDialog = DialogResult.OK Then
-            For Each elemento As HtmlElement In imgcount
+            For Each elemento As HtmlElement In images
                 ' Err tells, below, whether this image was read whole
                 Err.Clear()
                 src = elemento.GetAttribute("src").ToString
@@ -394,22 +393,22 @@ Partial Public Class frmMain
 
 
         ' Every other engine item is cleared and this one is set, so ToolStripDropDownButton2
-        ' finds exactly one engine checked. The values 0 and 1 convert to False and True.
-        WikipediaToolStripMenuItem1.Checked = 0
-        YouTubeToolStripMenuItem1.Checked = 0
-        YahooToolStripMenuItem1.Checked = 0
-        TwitterToolStripMenuItem1.Checked = 0
-        SoftpediaToolStripMenuItem.Checked = 0
-        PlayboyToolStripMenuItem1.Checked = 0
-        CrawlerToolStripMenuItem.Checked = 0
-        FaceBookToolStripMenuItem.Checked = 1
-        LycosToolStripMenuItem.Checked = 0
-        DuckDuckGoToolStripMenuItem.Checked = 0
-        CnetToolStripMenuItem.Checked = 0
-        BaiduToolStripMenuItem1.Checked = 0
-        BingToolStripMenuItem.Checked = 0
-        GoogleDefaultToolStripMenuItem.Checked = 0
-        AskToolStripMenuItem1.Checked = 0
+        ' finds exactly one engine checked.
+        WikipediaToolStripMenuItem1.Checked = False
+        YouTubeToolStripMenuItem1.Checked = False
+        YahooToolStripMenuItem1.Checked = False
+        TwitterToolStripMenuItem1.Checked = False
+        SoftpediaToolStripMenuItem.Checked = False
+        PlayboyToolStripMenuItem1.Checked = False
+        CrawlerToolStripMenuItem.Checked = False
+        FaceBookToolStripMenuItem.Checked = True
+        LycosToolStripMenuItem.Checked = False
+        DuckDuckGoToolStripMenuItem.Checked = False
+        CnetToolStripMenuItem.Checked = False
+        BaiduToolStripMenuItem1.Checked = False
+        BingToolStripMenuItem.Checked = False
+        GoogleDefaultToolStripMenuItem.Checked = False
+        AskToolStripMenuItem1.Checked = False
 
         ' This comes after the menu updates, so errors there are not covered. Only the navigate
         ' and settings lines are.
