@@ -4,7 +4,7 @@ Imports System.Net
 Public Class frmFavorites
     Dim url As String
     Dim dialog As DialogResult
-    Private Sub frmFavoritesEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFavorites_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim FavoriteCount As Integer = My.Settings.Favorites_Menu.Count
         Dim i As Integer
@@ -26,8 +26,7 @@ Public Class frmFavorites
             'Catch the app when a user enters that site does not exist.
             url = InputBox("Enter the URL to add to your Favorites list..." & vbCrLf & vbCrLf & _
                            "Leave out the Http://", "  Add URL", ("www."))
-            Dim IPHost As New IPHostEntry
-            IPHost = GetHostEntry(url)
+            GetHostEntry(url)
             ' A successful lookup counts as a Yes, so the Finally block adds the URL without
             ' asking.
             dialog = DialogResult.Yes
@@ -57,16 +56,16 @@ Public Class frmFavorites
         'Gets index of selected item in the list box, then uses that to delete the correct
         'item from list box, the array, and the file menu
         On Error Resume Next
-        Dim foo As Integer = lstFavorites.SelectedIndex
-        If foo > -1 Then
-            lstFavorites.Items.RemoveAt(foo)
+        Dim index As Integer = lstFavorites.SelectedIndex
+        If index > -1 Then
+            lstFavorites.Items.RemoveAt(index)
             ' The settings collection is removed at the same index as the list, which holds only
             ' while both were filled in the same order.
-            My.Settings.Favorites_Menu.RemoveAt(foo)
+            My.Settings.Favorites_Menu.RemoveAt(index)
 
             ' The dropdown holds 7 items ahead of the favourites, so list index 0 is dropdown
             ' index 7 and list index 2 is dropdown index 9.
-            frmMain.tsBtnFavorites.DropDownItems.RemoveAt(foo + 7)
+            frmMain.tsBtnFavorites.DropDownItems.RemoveAt(index + 7)
         End If
     End Sub
 
