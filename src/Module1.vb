@@ -11,9 +11,7 @@ Module Module1
         CType(sender, WebBrowser).Parent.Text = CType(sender, WebBrowser).DocumentTitle
         frmMain.ComboBox1.Text = CType(frmMain.TabControl1.SelectedTab.Controls(0), WebBrowser).Url.ToString()
         frmMain.ComboBox1.Items.Add(CType(sender, WebBrowser).Url.ToString())
-        Dim navInstance As WebBrowser = CType(sender, WebBrowser)
-        navInstance.ScriptErrorsSuppressed = True
-        Return
+        CType(sender, WebBrowser).ScriptErrorsSuppressed = True
     End Sub
 
 End Module

@@ -87,27 +87,19 @@ Partial Public Class frmMain
         ' Errors are skipped so that the handlers below are still attached when a settings read
         ' fails.
         On Error Resume Next
-        Dim s As String
-        Dim sa As String
-        Dim xx As StringEnumerator = My.Settings.txt1.GetEnumerator()
 
         ' Search Box and Auto Complete
-        While xx.MoveNext()
-            s = xx.Current
+        For Each s As String In My.Settings.txt1
             Search.AutoCompleteCustomSource.Add(s)
-
-        End While
+        Next
 
         ' With an empty History, Item(0) throws, and the address box keeps its text.
         ComboBox1.Text = My.Settings.History.Item(0)
 
         ' Address Box and Auto Complete
-        Dim x As StringEnumerator = My.Settings.History.GetEnumerator()
-        While x.MoveNext()
-            sa = x.Current
-            ComboBox1.AutoCompleteCustomSource.Add(sa)
-
-        End While
+        For Each address As String In My.Settings.History
+            ComboBox1.AutoCompleteCustomSource.Add(address)
+        Next
 
         ' Basic Web Control Events, each removed before it is added, as Done is below:
         RemoveHandler CType(TabControl1.SelectedTab.Controls(0), WebBrowser).ProgressChanged, AddressOf Me.web_ProgressChanged
