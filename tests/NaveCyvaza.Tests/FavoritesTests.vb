@@ -1,4 +1,4 @@
-' J7: favorites.
+' Favorites.
 Public Class FavoritesTests
 
     Private Const FixedItems As Integer = 7

@@ -1,6 +1,6 @@
 Imports Microsoft.Win32
 
-' J11: options and help.
+' Options and help.
 Public Class OptionsTests
 
     <Fact>

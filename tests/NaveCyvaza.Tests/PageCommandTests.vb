@@ -1,4 +1,4 @@
-' J8, J9 and J10: links, page commands, editing and viewing.
+' Links, page commands, editing and viewing.
 Public Class PageCommandTests
 
     <Fact>

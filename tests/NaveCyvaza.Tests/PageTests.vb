@@ -1,4 +1,4 @@
-' J2 and J3: opening an address and moving through pages.
+' Opening an address and moving through pages.
 Public Class PageTests
 
     Private Shared Sub Type(ByVal f As frmMain, ByVal address As String)

@@ -1,4 +1,4 @@
-' J6: web search with every engine.
+' Web search with every engine.
 Public Class SearchTests
 
     <Fact>

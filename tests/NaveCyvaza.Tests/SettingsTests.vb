@@ -1,4 +1,4 @@
-' J6, J7: what the user adds is kept from one run to the next.
+' What the user adds is kept from one run to the next.
 Public Class SettingsTests
 
     <Fact>

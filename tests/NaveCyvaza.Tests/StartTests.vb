@@ -1,4 +1,4 @@
-' J1: start and close.
+' Start and close.
 Public Class StartTests
 
     <Fact>

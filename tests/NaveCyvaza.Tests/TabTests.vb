@@ -1,4 +1,4 @@
-' J4 and J5: tabs and windows.
+' Tabs and windows.
 Public Class TabTests
 
     <Fact>
