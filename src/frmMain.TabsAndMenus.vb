@@ -324,7 +324,7 @@ Partial Public Class frmMain
             For Each elemento As HtmlElement In images
                 ' Err tells, below, whether this image was read whole
                 Err.Clear()
-                src = elemento.GetAttribute("src").ToString
+                src = elemento.GetAttribute("src")
 
                 Dim wr As WebRequest = WebRequest.Create(src)
                 Dim wres As HttpWebResponse = wr.GetResponse
