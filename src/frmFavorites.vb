@@ -1,6 +1,5 @@
 Imports System.Net.Dns
 Imports System.Net.Sockets
-Imports System.Net
 Public Class frmFavorites
     Dim url As String
     Dim dialog As DialogResult

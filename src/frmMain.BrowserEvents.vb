@@ -1,5 +1,4 @@
 Imports Microsoft.Win32
-Imports System.Collections.Specialized
 
 
 Partial Public Class frmMain
